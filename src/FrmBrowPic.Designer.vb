@@ -1,4 +1,4 @@
-Public Class FrmBrowPic
+Partial Public Class FrmBrowPic
 	Inherits System.Windows.Forms.Form
 
 #Region " Windows 窗体设计器生成的代码 "

@@ -72,7 +72,7 @@ Public Class frmMain
         If Not sqlconn Is Nothing Then
             sqlconn.Close()
             '更新系统信息 
-            Dim olecn As New OleDb.OleDbConnection
+            Dim olecn As New Odbc.OdbcConnection
             clsAccCN.DBName = SysDBName : clsAccCN.DBPass = SysDBPass
             olecn = clsAccCN.AccessLink
             Dim sqlstr As String
@@ -102,14 +102,14 @@ Public Class frmMain
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MyName = Replace(Application.ExecutablePath, ".exe", "")
-        MyName = Mid(MyName, MyName.LastIndexOf("\") + 2)
+        MyName = Mid(MyName, MyName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 2)
         Me.Text = MyName
 
-        Dim oleconn As New OleDb.OleDbConnection
-        Dim olerd As OleDb.OleDbDataReader
+        Dim oleconn As New Odbc.OdbcConnection
+        Dim olerd As Odbc.OdbcDataReader
         Dim strAccDB As String
         strAccDB = Application.ExecutablePath
-        SysDBName = Mid(strAccDB, 1, strAccDB.LastIndexOf("\") + 1) & SysDBName
+        SysDBName = Mid(strAccDB, 1, strAccDB.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1) & SysDBName
         If Dir(SysDBName) = "" Then
             lbMsg.ForeColor = ErrColor : lbMsg.Text = "工具配置文件丢失，工具无法运行。" : Exit Sub
         End If

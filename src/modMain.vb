@@ -17,8 +17,8 @@ Module modMain
 
     Public Function GetSysPath() As String
         Dim s As String = Application.StartupPath()
-        ' Root paths like "C:\" already end in a backslash, so one is added only when missing.
-        If Mid(s, Len(s), 1) <> "\" Then s = s & "\"
+        ' Root paths like "C:\" already end in a separator, so one is added only when missing.
+        If Mid(s, Len(s), 1) <> IO.Path.DirectorySeparatorChar Then s = s & IO.Path.DirectorySeparatorChar
         Return s
     End Function
 
