@@ -41,6 +41,12 @@ Module Helpers
         Return frm
     End Function
 
+    Public Sub CloseAllForms()
+        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
+            frm.Close()
+        Next
+    End Sub
+
     Public Sub Click(ByVal button As Button)
         button.PerformClick()
         Application.DoEvents()

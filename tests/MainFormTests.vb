@@ -9,9 +9,7 @@ Public Class MainFormTests
 
     <TearDown>
     Public Sub CloseForms()
-        For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList()
-            frm.Close()
-        Next
+        CloseAllForms()
     End Sub
 
     <Test>

@@ -19,7 +19,7 @@ Namespace clsConn
                 cn.Open()
                 Return cn
             Catch ex As Exception
-                ErrMsg = ex.Message
+                ErrMsg = ServerMessage(ex)
                 Return Nothing
             End Try
         End Function
@@ -33,11 +33,17 @@ Namespace clsConn
                 cmd.ExecuteNonQuery()
                 Return True
             Catch ex As Exception
-                ErrMsg = ex.Message
+                ErrMsg = ServerMessage(ex)
                 Return False
             Finally
                 cn.Close()
             End Try
+        End Function
+
+        ''' <summary>The server's own words: Mono's SqlException.Message repeats the first of them.</summary>
+        Private Function ServerMessage(ByVal ex As Exception) As String
+            If TypeOf ex Is SqlException Then Return String.Join(vbLf, DirectCast(ex, SqlException).Errors.Cast(Of SqlError).Select(Function(e) e.Message))
+            Return ex.Message
         End Function
 
         ''' <summary>Opens the settings database file named by DBName.</summary>

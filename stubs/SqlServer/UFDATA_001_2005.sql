@@ -1,0 +1,1 @@
+-- Sample data of the SQL Server stand-in: account 001's database for 2005, empty.
