@@ -42,12 +42,12 @@ Public Class FrmBrowPic
 			' Val turns the passed tag into an index into Pic, giving 0 for non-numeric text; this
 			' first image is opened without checking it exists.
 			iAt = Val(str)
-            picJieTu.Image = System.Drawing.Image.FromFile(csys.GetFilePath(strSysPath) & "bin\" & Pic(iAt))
+            picJieTu.Image = System.Drawing.Image.FromFile(csys.GetFilePath(strSysPath) & "bin/" & Pic(iAt))
         Else
             Select Case str
                 Case "first"
                     For i = 0 To count
-                        strPath = csys.GetFilePath(strSysPath) & "bin\" & Pic(i)
+                        strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
                         ' Dir returns an empty string for a missing file, so missing numbers are
                         ' skipped and iAt moves only to an image that was found.
                         If Dir(strPath) <> "" Then
@@ -59,7 +59,7 @@ Public Class FrmBrowPic
                 Case "priod"
                     ' When iAt is 0 this loop never runs and the picture stays as it is.
                     For i = iAt - 1 To 0 Step -1
-                        strPath = csys.GetFilePath(strSysPath) & "bin\" & Pic(i)
+                        strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
                         If Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i
@@ -68,7 +68,7 @@ Public Class FrmBrowPic
                     Next i
                 Case "next"
                     For i = iAt + 1 To count
-                        strPath = csys.GetFilePath(strSysPath) & "bin\" & Pic(i)
+                        strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
                         If Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i
@@ -78,7 +78,7 @@ Public Class FrmBrowPic
                 Case "last"
                     ' The scan stops at iAt, so with no later file the current image is reloaded.
                     For i = count To iAt Step -1
-                        strPath = csys.GetFilePath(strSysPath) & "bin\" & Pic(i)
+                        strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
                         If Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i

@@ -85,7 +85,7 @@ Partial Class frmXinXi
                     lbDianHua.Text = Trim(drRow!GongSiDianHua.ToString)
                     lbSHouJi.Text = Trim(drRow!GongSiSHouJi.ToString)
                     lbYouXiang.Text = Trim(drRow!GongSiYouXiang.ToString)
-                    GongSiLOGO = strPath & "bin\LOGO"
+                    GongSiLOGO = strPath & "bin/LOGO"
                     If Dir(GongSiLOGO) <> "" Then
                         picLogo.Image = System.Drawing.Image.FromFile(GongSiLOGO)
                     End If
@@ -98,7 +98,7 @@ Partial Class frmXinXi
 		
 		' load jietu pictures
 		For i = 0 To intUpper
-			strPic = GetSysPath() & "BIN/" & Pic(i)
+			strPic = GetSysPath() & "bin/" & Pic(i)
 			' An empty name or a missing file leaves that box without image or Tag.
 			If Pic(i) <> "" And Dir(strPic) <> "" Then
 				Select Case i
@@ -107,13 +107,13 @@ Partial Class frmXinXi
 						picJieTu0.Tag = "0"
 					Case 1
 						picJieTu1.Image = System.Drawing.Image.FromFile(strPic)
-						picJieTu1.Tag = "0"
+						picJieTu1.Tag = "1"
 					Case 2
 						picJieTu2.Image = System.Drawing.Image.FromFile(strPic)
-						picJieTu2.Tag = "0"
+						picJieTu2.Tag = "2"
 					Case 3
 						picJieTu3.Image = System.Drawing.Image.FromFile(strPic)
-						picJieTu3.Tag = "0"
+						picJieTu3.Tag = "3"
 				End Select
 			End If
 		Next i
