@@ -13,6 +13,7 @@ Module Helpers
         Sqlite(File.ReadAllText(Path.Combine(ExeDir, "Config.sql")) & sql)
     End Sub
 
+    ''' <summary>Runs SQL on an SQLite file (Config.TST unless named) with the sqlite3 shell; its output.</summary>
     Public Function Sqlite(ByVal sql As String, Optional ByVal dbFile As String = Nothing) As String
         Dim start As New ProcessStartInfo("sqlite3", """" & If(dbFile, ConfigFile) & """")
         start.UseShellExecute = False : start.RedirectStandardInput = True : start.RedirectStandardOutput = True
@@ -25,12 +26,11 @@ Module Helpers
     End Function
 
     ''' <summary>A new, empty platform folder in PINGTAI.</summary>
-    Public Function LayPlatform() As String
+    Public Sub LayPlatform()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "pingtai-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Environment.SetEnvironmentVariable("PINGTAI", folder)
-        Return folder
-    End Function
+    End Sub
 
     ''' <summary>frmMain started and loaded as Sub Main does, with modMain's path as at the program's start.</summary>
     Public Function OpenMain() As frmMain
