@@ -48,9 +48,9 @@ Public Class FrmBrowPic
                 Case "first"
                     For i = 0 To count
                         strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
-                        ' Dir returns an empty string for a missing file, so missing numbers are
-                        ' skipped and iAt moves only to an image that was found.
-                        If Dir(strPath) <> "" Then
+                        ' Empty names and missing files (Dir returns an empty string) are skipped,
+                        ' so iAt moves only to an image that was found.
+                        If Pic(i) <> "" And Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i
                             Exit For
@@ -60,7 +60,7 @@ Public Class FrmBrowPic
                     ' When iAt is 0 this loop never runs and the picture stays as it is.
                     For i = iAt - 1 To 0 Step -1
                         strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
-                        If Dir(strPath) <> "" Then
+                        If Pic(i) <> "" And Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i
                             Exit For
@@ -69,7 +69,7 @@ Public Class FrmBrowPic
                 Case "next"
                     For i = iAt + 1 To count
                         strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
-                        If Dir(strPath) <> "" Then
+                        If Pic(i) <> "" And Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i
                             Exit For
@@ -79,7 +79,7 @@ Public Class FrmBrowPic
                     ' The scan stops at iAt, so with no later file the current image is reloaded.
                     For i = count To iAt Step -1
                         strPath = csys.GetFilePath(strSysPath) & "bin/" & Pic(i)
-                        If Dir(strPath) <> "" Then
+                        If Pic(i) <> "" And Dir(strPath) <> "" Then
                             picJieTu.Image = System.Drawing.Image.FromFile(strPath)
                             iAt = i
                             Exit For

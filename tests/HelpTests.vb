@@ -69,16 +69,16 @@ Public Class HelpTests
 
     <Test>
     Public Sub ViewerOpensTheChosenPictureAndSkipsMissingOnes()
-        LayPicture("A.png", 11) : LayPicture("C.png", 33) : LayPicture("D.png", 44)
-        Dim frm As frmXinXi = OpenHelp("UPDATE XinXi SET Pic0 = 'A.png', Pic1 = 'B.png', Pic2 = 'C.png', Pic3 = 'D.png';")
+        LayPicture("A.png", 11) : LayPicture("C.png", 33)
+        Dim frm As frmXinXi = OpenHelp("UPDATE XinXi SET Pic0 = 'A.png', Pic1 = '', Pic2 = 'C.png', Pic3 = 'missing.png';")
         Raise(frm.picJieTu2, "OnDoubleClick", EventArgs.Empty)
         Dim viewer As FrmBrowPic = Application.OpenForms.OfType(Of FrmBrowPic)().Single()
         Dim widths As New List(Of Integer) From {viewer.picJieTu.Image.Width}
-        For Each button As ToolBarButton In {viewer.tbbtFirst, viewer.tbbtNext, viewer.tbbtNext, viewer.tbbtPriod, viewer.tbbtPriod, viewer.tbbtLast}
+        For Each button As ToolBarButton In {viewer.tbbtFirst, viewer.tbbtNext, viewer.tbbtNext, viewer.tbbtPriod, viewer.tbbtLast}
             Raise(viewer.tbMain, "OnButtonClick", New ToolBarButtonClickEventArgs(button))
             widths.Add(viewer.picJieTu.Image.Width)
         Next
-        Assert.AreEqual({33, 11, 33, 44, 33, 11, 44}, widths)
+        Assert.AreEqual({33, 11, 33, 33, 11, 33}, widths)
     End Sub
 
 End Class
