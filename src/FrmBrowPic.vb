@@ -35,6 +35,7 @@ Public Class FrmBrowPic
 		csys = New clsSystem.clsSystem
 		Dim strPath As String
 		Dim strSysPath As String
+		Dim imgOld As System.Drawing.Image = picJieTu.Image
 
 		strSysPath = GetSysPath()
 		If bOption Then
@@ -87,6 +88,8 @@ Public Class FrmBrowPic
                     Next i
             End Select
         End If
+		' The image that was replaced is released, so its file is no longer held open.
+		If Not imgOld Is Nothing AndAlso Not imgOld Is picJieTu.Image Then imgOld.Dispose()
 	End Sub
 
 End Class

@@ -125,7 +125,7 @@ Partial Class frmMain
         '
         Me.numNianDu.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.numNianDu.Location = New System.Drawing.Point(160, 192)
-        Me.numNianDu.Maximum = New Decimal(New Integer() {2020, 0, 0, 0})
+        Me.numNianDu.Maximum = New Decimal(New Integer() {9999, 0, 0, 0})
         Me.numNianDu.Minimum = New Decimal(New Integer() {1999, 0, 0, 0})
         Me.numNianDu.Name = "numNianDu"
         Me.numNianDu.Size = New System.Drawing.Size(72, 21)

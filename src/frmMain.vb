@@ -98,6 +98,7 @@ Public Class frmMain
         Else
             lbMsg.ForeColor = ErrColor : lbMsg.Text = "固定资产模块反年结失败。" & clsCN.ErrMsg
         End If
+        If Not sqlconn Is Nothing Then sqlconn.Close()
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

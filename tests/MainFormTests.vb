@@ -23,9 +23,9 @@ Public Class MainFormTests
 
     <Test>
     Public Sub LoadFillsTheFormFromConfig()
-        LayConfig("UPDATE XinXi SET DBServer = 'db1', DBUser = 'u1', DBPass = 'p1', ZHangTao = '002', NianDu = '2006', GongSiMingCHeng = '某公司';")
+        LayConfig("UPDATE XinXi SET DBServer = 'db1', DBUser = 'u1', DBPass = 'p1', ZHangTao = '002', NianDu = '2026', GongSiMingCHeng = '某公司';")
         Dim frm As frmMain = OpenMain()
-        Assert.AreEqual({"db1", "u1", "p1", "002", "2006"}, {frm.txtServer.Text, frm.txtUser.Text, frm.txtPass.Text, frm.txtZHangTao.Text, frm.numNianDu.Text})
+        Assert.AreEqual({"db1", "u1", "p1", "002", "2026"}, {frm.txtServer.Text, frm.txtUser.Text, frm.txtPass.Text, frm.txtZHangTao.Text, frm.numNianDu.Text})
         Assert.AreEqual("财务工具", frm.lbCHanPinLei.Text)
         Assert.AreEqual("TELSAVO.Tests  某公司", frm.Text)
     End Sub
