@@ -13,7 +13,7 @@ Public Class frmGongJu
         Me.Close()
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGongJu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Replaces the designer's placeholder title.
         Me.Text = modMain.MyName + " " + modMain.CHanPinLei
     End Sub
