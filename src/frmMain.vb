@@ -67,12 +67,12 @@ Public Class frmMain
             lbMsg.ForeColor = ErrColor : lbMsg.Text = "录入的帐套号或会计年度错误。" & aGongJu.ErrMsg : txtZHangTao.Focus() : Exit Sub
         End If
 
-        Dim sqlconn As New SqlConnection
+        Dim sqlconn As SqlConnection
         sqlconn = clsCN.ConnSQL
         If Not sqlconn Is Nothing Then
             sqlconn.Close()
             '更新系统信息 
-            Dim olecn As New Odbc.OdbcConnection
+            Dim olecn As Odbc.OdbcConnection
             clsAccCN.DBName = SysDBName : clsAccCN.DBPass = SysDBPass
             olecn = clsAccCN.AccessLink
             Dim sqlstr As String
@@ -88,7 +88,7 @@ Public Class frmMain
 
     Private Sub JieJue()
         '连接数据库
-        Dim sqlconn As New SqlConnection
+        Dim sqlconn As SqlConnection
         clsCN.DBName = "ufsystem"
         sqlconn = clsCN.ConnSQL
         Dim sqlstr As String
@@ -106,7 +106,7 @@ Public Class frmMain
         MyName = Mid(MyName, MyName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 2)
         Me.Text = MyName
 
-        Dim oleconn As New Odbc.OdbcConnection
+        Dim oleconn As Odbc.OdbcConnection
         Dim olerd As Odbc.OdbcDataReader
         Dim strAccDB As String
         strAccDB = Application.ExecutablePath

@@ -42,7 +42,7 @@ Partial Class frmXinXi
 	
 	Private Sub frmXinXi_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 		
-		Dim cnAcc As New System.Data.Odbc.OdbcConnection
+		Dim cnAcc As System.Data.Odbc.OdbcConnection
 		Dim intUpper As Integer
 		Dim drRow As System.Data.Odbc.OdbcDataReader
 		Dim strPath As String = modMain.GetSysPath 'System Path
