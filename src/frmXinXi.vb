@@ -70,7 +70,7 @@ Partial Class frmXinXi
 			txtSHuoMing.Text = Replace(drRow!SHuoMing.ToString, "//", vbCrLf)
 			' read picture name into array
 			For i = 0 To intUpper
-				Pic(i) = Trim(drRow("Pic" & Trim(i.ToString)).ToString)
+				Pic(i) = Trim(drRow("Pic" & i).ToString)
 			Next i
             XianSHi = Trim(drRow!XianSHi.ToString)
             ' Any value other than "1" leaves the company panel hidden.
